@@ -1,0 +1,21 @@
+Public Class StartTests
+    <Fact>
+    Public Sub ShowsNodeSetupFromSettingsAndKeepsNodeControlsDisabled()
+        Run(Sub()
+                XML.UpdateXML(Settings.XML_SettingsFile, "Set_ID", "NODE", "TT2", "3")
+                XML.UpdateXML(Settings.XML_SettingsFile, "Set_ID", "NODE", "CAL3", "333")
+                XML.UpdateXML(Settings.XML_SettingsFile, "Set_ID", "NODE", "FLOW4", "1")
+                XML.UpdateXML(Settings.XML_SettingsFile, "Set_ID", "NODE", "FLOW1", "0")
+                TaB.My.Settings.Max_Hold = 321
+                TaB.My.Settings.Max_Move = 654
+                Dim f As FrmMain = Fresh()
+                Assert.Equal("Credit", f.Cmb2.Text)
+                Assert.Equal("333", f.TxtCal3.Text)
+                Assert.True(f.ChkFlowD4.Checked)
+                Assert.False(f.ChkFlowD1.Checked)
+                Assert.Equal("321", f.TxtMaxHoldCurr.Text)
+                Assert.Equal("654", f.TxtMaxMoveCurr.Text)
+                Assert.False(f.BtnConfig.Enabled Or f.DoTap1.Enabled Or f.BtnStop.Enabled)
+            End Sub)
+    End Sub
+End Class
