@@ -6,14 +6,13 @@ Imports System.Threading
 
 ''' <summary>
 ''' Test helper: runs each test on one UI thread, as the program does, and plays the node on the
-''' far end of a socat pty pair whose near end, /dev/ttyS91, is the port TaB opens.
+''' far end of the socat pty pair whose near end, /dev/ttyS91, is the port TaB opens.
 ''' </summary>
 Friend Module Node
     Public Const PortName As String = "/dev/ttyS91"
     Private Const NodeEnd As String = "/tmp/tab-test-node"
     Private ReadOnly Work As New BlockingCollection(Of Action)
     Private UiThread As Thread
-    Private Socat As Process
     Private Line As SerialPort
 
     ''' <summary>Runs body on the UI thread and rethrows what it throws.</summary>
@@ -43,11 +42,9 @@ Friend Module Node
         If failed IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failed).Throw()
     End Sub
 
-    ''' <summary>Starts the pty pair once and opens the node's end of it.</summary>
+    ''' <summary>Opens, once, the node's end of the pty pair that run.sh starts.</summary>
     Public Sub Pair()
-        If Socat IsNot Nothing Then Exit Sub
-        Socat = Process.Start("socat", "pty,raw,echo=0,link=" & PortName & " pty,raw,echo=0,link=" & NodeEnd)
-        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() Socat.Kill()
+        If Line IsNot Nothing Then Exit Sub
         Dim until As Date = Now.AddSeconds(5)
         Do Until IO.File.Exists(PortName) And IO.File.Exists(NodeEnd) Or Now > until
             Thread.Sleep(20)
