@@ -289,7 +289,7 @@ Public Class FrmMain
 
     End Function
 
-    Private Sub BtnClearTap_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BtnClearTap_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClearTap.Click
 
         LstTap.Items.Clear()
         ToolStripStatusLabel_MsgTap.Text = "Tap: 0"
@@ -322,6 +322,22 @@ Public Class FrmMain
 
     Private Sub Tsi_ClearTap_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tsi_ClearTap.Click
         BtnClearTap_Click(sender, e)
+    End Sub
+
+    Private Sub Tsi_TapToExcel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tsi_TapToExcel.Click
+
+        ' Excel opens the list as a .csv file split by the list separator: the headers, then a
+        ' line per tap.
+        Dim sep As String = Globalization.CultureInfo.CurrentCulture.TextInfo.ListSeparator
+        Dim cols As IEnumerable(Of ColumnHeader) = LstTap.Columns.Cast(Of ColumnHeader)()
+        Dim lines As New List(Of String)
+        lines.Add(String.Join(sep, cols.Select(Function(c) c.Text)))
+        For Each itm As ListViewItem In LstTap.Items
+            lines.Add(String.Join(sep, cols.Select(Function(c) itm.SubItems(c.Index).Text)))
+        Next
+        IO.File.WriteAllLines("Tap.csv", lines)
+        Logging("Tap list written to " & IO.Path.GetFullPath("Tap.csv"), 4)
+
     End Sub
 
     Private Sub RichTextBox_Log_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles RichTextBox_Log.KeyDown
@@ -465,7 +481,7 @@ Public Class FrmMain
 #Region " LEFT PANEL "
 
 
-    Private Sub BtnVipVal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BtnVipVal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnVipVal.Click
         FrmVIP_Val.Show()
     End Sub
 

@@ -406,8 +406,12 @@ Module Serial
                 FrmMain.Handle_Config()
             Case CType(Settings.PACKET_TYPE.ACK, Byte)
                 FrmMain.Logging("ACK", 1)
+                Settings.dblACKcnt += 1
+                FrmMain.ToolStripStatusLabel_Ack.Text = "ACK: " & Settings.dblACKcnt
             Case CType(Settings.PACKET_TYPE.NACK, Byte)
                 FrmMain.Logging("NACK", 1)
+                Settings.dblNACKcnt += 1
+                FrmMain.ToolStripStatusLabel_Nack.Text = "NACK: " & Settings.dblNACKcnt
             Case CType(Settings.PACKET_TYPE.Error_, Byte)
                 FrmMain.Logging("ERROR: " & Return_Error(CType(Ser_Bytes_In(4), Settings.ERROR_TYPE)), 3)
             Case CType(Settings.PACKET_TYPE.DebugInfo, Byte)

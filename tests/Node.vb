@@ -66,6 +66,7 @@ Friend Module Node
     Public Function Connected(Optional ByVal version As Byte = 21) As FrmMain
         Pair()
         Dim f As FrmMain = Fresh()
+        Line.DiscardInBuffer()
         f.BtnRefreshCOM.PerformClick()
         f.CboSerialPorts.SelectedItem = PortName
         f.BtnStart.PerformClick()
@@ -75,15 +76,17 @@ Friend Module Node
         Return f
     End Function
 
-    ''' <summary>Sends a node frame: start, length, command and data, checksum.</summary>
+    ''' <summary>A frame: start, length, command and data, checksum.</summary>
+    Public Function Frame(ByVal ParamArray body() As Byte) As Byte()
+        Dim f As New List(Of Byte) From {&H7E, CByte(body.Length >> 8), CByte(body.Length And &HFF)}
+        f.AddRange(body)
+        f.Add(CByte(255 - (body.Sum(Function(b) CInt(b)) And 255)))
+        Return f.ToArray()
+    End Function
+
+    ''' <summary>Sends a node frame.</summary>
     Public Sub Answer(ByVal ParamArray body() As Byte)
-        Dim frame(body.Length + 3) As Byte
-        frame(0) = &H7E
-        frame(1) = CByte(body.Length >> 8)
-        frame(2) = CByte(body.Length And &HFF)
-        body.CopyTo(frame, 3)
-        frame(frame.Length - 1) = Serial.Calc_CRC(frame)
-        Line.Write(frame, 0, frame.Length)
+        Raw(Frame(body))
     End Sub
 
     ''' <summary>Sends raw bytes as they are.</summary>
