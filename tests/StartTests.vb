@@ -18,4 +18,17 @@ Public Class StartTests
                 Assert.False(f.BtnConfig.Enabled Or f.DoTap1.Enabled Or f.BtnStop.Enabled)
             End Sub)
     End Sub
+
+    <Fact>
+    Public Sub WiderWindowWidensTheSplitPanes()
+        Run(Sub()
+                Dim f As FrmMain = Fresh()
+                f.WindowState = FormWindowState.Normal
+                Pump(50)
+                Dim width As Integer = f.SplitContainer1.Width
+                f.Width += 100
+                Pump(50)
+                Assert.Equal(width + 100, f.SplitContainer1.Width)
+            End Sub)
+    End Sub
 End Class
