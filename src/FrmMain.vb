@@ -230,6 +230,7 @@ Public Class FrmMain
         DoTap1.Enabled = tf
         DoTap2.Enabled = tf
         DoTap3.Enabled = tf
+        DoTap4.Enabled = tf
         CboFoam.Enabled = tf
 
         ' Nodes below version 20 have no foam setting, so the combo stays disabled whatever tf is.

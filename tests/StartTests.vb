@@ -15,7 +15,7 @@ Public Class StartTests
                 Assert.False(f.ChkFlowD1.Checked)
                 Assert.Equal("321", f.TxtMaxHoldCurr.Text)
                 Assert.Equal("654", f.TxtMaxMoveCurr.Text)
-                Assert.False(f.BtnConfig.Enabled Or f.DoTap1.Enabled Or f.BtnStop.Enabled)
+                Assert.False(f.BtnConfig.Enabled Or f.DoTap1.Enabled Or f.DoTap4.Enabled Or f.BtnStop.Enabled)
             End Sub)
     End Sub
 
