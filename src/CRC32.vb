@@ -36,7 +36,7 @@ Public Class CRC32
         ' Starts at all ones and is inverted on return, so an empty array gives 0.
         Dim crc As UInteger = &HFFFFFFFFUI
         For i As Integer = 0 To bytes.Length - 1
-            Dim index As Byte = CByte((crc >> 24) Xor bytes(i))
+            Dim index As Byte = CByte((crc And &HFFUI) Xor bytes(i))
             crc = CType((crc >> 8) Xor table(index), UInteger)
         Next
         Return CType(Not crc, UInteger)
@@ -48,7 +48,7 @@ Public Class CRC32
     Public Shared Function ComputeChecksumlen(bytes() As Byte, len As Integer) As UInteger
         Dim crc As UInteger = &HFFFFFFFFUI
         For i As Integer = 0 To len - 1
-            Dim index As Byte = CByte((crc >> 24) Xor bytes(i))
+            Dim index As Byte = CByte((crc And &HFFUI) Xor bytes(i))
             crc = CType((crc >> 8) Xor table(index), UInteger)
         Next
         Return CType(Not crc, UInteger)

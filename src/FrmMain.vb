@@ -691,9 +691,9 @@ Public Class FrmMain
             Serial.DoConfig2(TxtMaxHoldCurr.Text, TxtMaxMoveCurr.Text, CboFoam.SelectedIndex)
         End If
 
-        ' These lines run after the send, so empty text that makes CInt throw leaves the node
-        ' configured but the settings unchanged. Load reads the currents from My.Settings, not
-        ' from the MAXHC and MAXMC XML entries written on Leave.
+        ' These lines run after the send, which is skipped for text that is not a number; empty
+        ' text then makes CInt throw and leaves the settings unchanged. Load reads the currents
+        ' from My.Settings, not from the MAXHC and MAXMC XML entries written on Leave.
         My.Settings.Max_Hold = CInt(TxtMaxHoldCurr.Text)
         My.Settings.Max_Move = CInt(TxtMaxMoveCurr.Text)
 

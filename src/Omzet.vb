@@ -41,7 +41,7 @@ Module Omzet
     '
     ' DESCRIPTION   Returns two bytes based on integer value 
     '
-    Public Function Int_CAL(ByVal i As Short, ByVal val_h As Byte, ByVal val_l As Byte) As Object
+    Public Function Int_CAL(ByVal i As Short, ByRef val_h As Byte, ByRef val_l As Byte) As Object
         val_h = CType((i >> 8) And &HFF, Byte)
         val_l = CType(i And &HFF, Byte)
 

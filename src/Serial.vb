@@ -29,6 +29,8 @@ Module Serial
             Dim m() As Byte = BitConverter.GetBytes(CInt(maxm))
             data(6) = m(1)
             data(7) = m(0)
+        Else
+            Exit Sub
         End If
         data(8) = Calc_CRC(data)
         Send_String(data)
@@ -56,6 +58,8 @@ Module Serial
             Dim m() As Byte = BitConverter.GetBytes(CInt(maxm))
             data(6) = m(1)
             data(7) = m(0)
+        Else
+            Exit Sub
         End If
         data(8) = 0
         data(9) = CType(foam, Byte)
@@ -239,13 +243,13 @@ Module Serial
     Private Function GetCalVal(ByVal dose As Byte) As Integer
         Select Case dose
             Case 0
-                Return CType(FrmMain.TxtCal1.Text, Integer)
+                Return CInt(Val(FrmMain.TxtCal1.Text))
             Case 1
-                Return CType(FrmMain.TxtCal2.Text, Integer)
+                Return CInt(Val(FrmMain.TxtCal2.Text))
             Case 2
-                Return CType(FrmMain.TxtCal3.Text, Integer)
+                Return CInt(Val(FrmMain.TxtCal3.Text))
             Case 3
-                Return CType(FrmMain.TxtCal4.Text, Integer)
+                Return CInt(Val(FrmMain.TxtCal4.Text))
             Case Else
                 Return CType(0, Integer)
         End Select
@@ -422,7 +426,7 @@ Module Serial
                     FrmMain.Logging(tmp, 2)
                 End If
             Case Else
-                FrmMain.Logging("UNKNOWN MESSAGE: " & BitConverter.ToString(Ser_Bytes_In, 0, CInt(SerialFrameLen)), 1)
+                FrmMain.Logging("UNKNOWN MESSAGE: " & BitConverter.ToString(Ser_Bytes_In, 0, CInt(SerialFrameLen + 4)), 1)
         End Select
     End Sub
 
@@ -483,8 +487,8 @@ Module Serial
     ' DESCRIPTION Calculates the CheckSum (CRC)
     '
     Public Function Calc_CRC(ByVal data() As Byte) As Byte
-        Dim i As Short
-        Dim Length As Short = CType((CInt(data(1)) << 8) + data(2), Short)
+        Dim i As Integer
+        Dim Length As Integer = (CInt(data(1)) << 8) + data(2)
         Dim cks As Integer = 0
         For i = 0 To Length - 1
             cks += CInt(data(i + 3))

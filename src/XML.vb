@@ -25,6 +25,7 @@ Module XML
         xDoc.XmlResolver = Nothing
         xDoc.Load(xmlFile)
         Dim MyNode As XmlNode = xDoc.SelectSingleNode(String.Format("Settings/Setting[{0} = '{1}']/{2}", mainsrc, Id, item))
+        If (MyNode Is Nothing) Then Return Nothing
         Return MyNode.InnerText
     End Function
 

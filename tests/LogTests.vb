@@ -37,6 +37,8 @@ Public Class LogTests
                 Logged("hi!")
                 f.ChkLogDebug.Checked = False
                 Answer(&HFF, Asc("n"), Asc("o"))
+                Answer(&H55, 1)
+                Logged("UNKNOWN MESSAGE: 7E-00-02-55-01-A9")
                 Answer(6, 2)
                 Logged("FOAM STATE: Foam detected, barrol empty")
                 Assert.DoesNotContain("no" & vbLf, Log())

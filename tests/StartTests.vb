@@ -20,6 +20,20 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub StartsWhenAnItemIsMissingFromSettings()
+        Run(Sub()
+                Dim saved As String = IO.File.ReadAllText(Settings.XML_SettingsFile)
+                Try
+                    IO.File.WriteAllText(Settings.XML_SettingsFile, saved.Replace("<FLOW4>1</FLOW4>", "").Replace("<FLOW4>0</FLOW4>", ""))
+                    Dim f As FrmMain = Fresh()
+                    Assert.False(f.ChkFlowD4.Checked Or f.DoTap1.Enabled)
+                Finally
+                    IO.File.WriteAllText(Settings.XML_SettingsFile, saved)
+                End Try
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub WiderWindowWidensTheSplitPanes()
         Run(Sub()
                 Dim f As FrmMain = Fresh()

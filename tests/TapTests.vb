@@ -26,6 +26,9 @@ Public Class TapTests
                 f.ChkFlowD3.Checked = False
                 Answer(1, 2, 1)
                 Expect(Frame(2, 2, 0, 1, &H11, &H70, 1, 0))
+                f.TxtCal3.Text = ""
+                Answer(1, 2, 1)
+                Expect(Frame(2, 2, 0, 0, 0, 0, 1, 0))
                 f.ChkNoTapResp.Checked = True
                 Answer(1, 2, 1)
                 Logged("Dose changed: 2 - 1")
