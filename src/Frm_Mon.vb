@@ -5,7 +5,7 @@ Partial Public Class Frm_Mon
     Private moncnt As Long
 #End Region
 #Region "Form Closed"
-    Private Sub Frm_Mon_16_4_EL_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub Frm_Mon_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Timer1.Enabled = False
         Settings.MonBuzy = False
     End Sub
@@ -37,7 +37,7 @@ Partial Public Class Frm_Mon
 #End Region
 #Region "Form initialization"
     'initialization for the form
-    Private Sub Frm_Mon_16_4_EL_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub Frm_Mon_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Dim i As Integer
 
         Settings.MonBuzy = True
