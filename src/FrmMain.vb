@@ -575,8 +575,7 @@ Public Class FrmMain
         If IsNumeric(TxtCal1.Text) Then
             XML.UpdateXML("SETTINGS\Settings.xml", "Set_ID", "NODE", "CAL1", TxtCal1.Text)
         Else
-            ' CStr(0) + CStr(48) is "048", which CInt turns into 48, the exclamation style.
-            MsgBox("Not a valid number", CInt(CStr(0) + CStr(48)), "Error")
+            MsgBox("Not a valid number", MsgBoxStyle.Exclamation, "Error")
             TxtCal1.Focus()
         End If
     End Sub
@@ -587,7 +586,7 @@ Public Class FrmMain
         If IsNumeric(TxtCal2.Text) Then
             XML.UpdateXML("SETTINGS\Settings.xml", "Set_ID", "NODE", "CAL2", TxtCal2.Text)
         Else
-            MsgBox("Not a valid number", CInt(CStr(0) + CStr(48)), "Error")
+            MsgBox("Not a valid number", MsgBoxStyle.Exclamation, "Error")
             TxtCal2.Focus()
         End If
     End Sub
@@ -597,7 +596,7 @@ Public Class FrmMain
         If IsNumeric(TxtCal3.Text) Then
             XML.UpdateXML("SETTINGS\Settings.xml", "Set_ID", "NODE", "CAL3", TxtCal3.Text)
         Else
-            MsgBox("Not a valid number", CInt(CStr(0) + CStr(48)), "Error")
+            MsgBox("Not a valid number", MsgBoxStyle.Exclamation, "Error")
             TxtCal3.Focus()
         End If
     End Sub
@@ -606,7 +605,7 @@ Public Class FrmMain
         If IsNumeric(TxtCal4.Text) Then
             XML.UpdateXML("SETTINGS\Settings.xml", "Set_ID", "NODE", "CAL4", TxtCal4.Text)
         Else
-            MsgBox("Not a valid number", CInt(CStr(0) + CStr(48)), "Error")
+            MsgBox("Not a valid number", MsgBoxStyle.Exclamation, "Error")
             TxtCal4.Focus()
         End If
     End Sub
@@ -640,7 +639,7 @@ Public Class FrmMain
             XML.UpdateXML("SETTINGS\Settings.xml", "Set_ID", "NODE", "MAXHC", TxtMaxHoldCurr.Text)
 
         Else
-            MsgBox("Not a valid number", CInt(CStr(0) + CStr(48)), "Error")
+            MsgBox("Not a valid number", MsgBoxStyle.Exclamation, "Error")
             TxtMaxHoldCurr.Focus()
         End If
 
@@ -661,7 +660,7 @@ Public Class FrmMain
             XML.UpdateXML("SETTINGS\Settings.xml", "Set_ID", "NODE", "MAXMC", TxtMaxMoveCurr.Text)
 
         Else
-            MsgBox("Not a valid number", CInt(CStr(0) + CStr(48)), "Error")
+            MsgBox("Not a valid number", MsgBoxStyle.Exclamation, "Error")
             TxtMaxMoveCurr.Focus()
         End If
 
