@@ -176,7 +176,7 @@ Public Class FrmMain
                 End With
 
                 ' This is set only once the port is open, before the first send.
-                Serial.SerialRecState = 0 'Wait for Start
+                Serial.SerialRecState = Settings.REC_STATE.WaitForStart
 
                 BtnStart.Image = My.Resources.Pause_Normal_Red_icon_16_16
                 ToolStripStatusLabel_Serial.Text = "Port " + CStr(SerialPortLON.PortName) + " open"
@@ -704,34 +704,30 @@ Public Class FrmMain
 
     'Servopos
     Private Sub BtnSetPos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSetPos.Click
-        ' Code 160 moves the servo to the slider value. Codes 161, 162 and 163 store that value as
-        ' the open, close and service position.
-        Serial.Send_SetServoPos(160, CByte(TrbServoPos.Value))
+        Serial.Send_SetServoPos(Settings.PACKET_TYPE.SetServoPos, CByte(TrbServoPos.Value))
     End Sub
     Private Sub TrbServoPos_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrbServoPos.ValueChanged
         LblServoPos.Text = CStr(TrbServoPos.Value)
     End Sub
 
     Private Sub BtnSaveOpenPos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSaveOpenPos.Click
-        Serial.Send_SetServoPos(161, CByte(TrbServoPos.Value))
+        Serial.Send_SetServoPos(Settings.PACKET_TYPE.SaveServoOpenPos, CByte(TrbServoPos.Value))
     End Sub
 
     Private Sub BtnSaveServPos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSaveServPos.Click
-        Serial.Send_SetServoPos(163, CByte(TrbServoPos.Value))
+        Serial.Send_SetServoPos(Settings.PACKET_TYPE.SaveServoServicePos, CByte(TrbServoPos.Value))
     End Sub
 
     Private Sub BtnSaveClosePos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSaveClosePos.Click
-        Serial.Send_SetServoPos(162, CByte(TrbServoPos.Value))
+        Serial.Send_SetServoPos(Settings.PACKET_TYPE.SaveServoClosePos, CByte(TrbServoPos.Value))
     End Sub
 
     Private Sub BtnServMin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnServMin.Click
-        If TrbServoPos.Value > 0 Then TrbServoPos.Value -= 1
+        If TrbServoPos.Value > TrbServoPos.Minimum Then TrbServoPos.Value -= 1
     End Sub
 
     Private Sub BtnServMax_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnServMax.Click
-        ' 200 matches TrbServoPos.Maximum and 0 at BtnServMin matches its minimum, so the value
-        ' always fits in the CByte at the send.
-        If TrbServoPos.Value < 200 Then TrbServoPos.Value += 1
+        If TrbServoPos.Value < TrbServoPos.Maximum Then TrbServoPos.Value += 1
     End Sub
 
     Private Sub DoTap1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DoTap1.Click

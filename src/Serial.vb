@@ -20,7 +20,7 @@ Module Serial
         data(2) = CType(templen And &HFF, Byte)
         templen >>= 8
         data(1) = CType(templen And &HFF, Byte)
-        data(3) = &H20 'Command code
+        data(3) = Settings.PACKET_TYPE.Config 'Command code
 
         If IsNumeric(maxh) And IsNumeric(maxm) Then
             Dim h() As Byte = BitConverter.GetBytes(CInt(maxh))
@@ -49,7 +49,7 @@ Module Serial
         data(2) = CType(templen And &HFF, Byte)
         templen >>= 8
         data(1) = CType(templen And &HFF, Byte)
-        data(3) = &H20 'Command code
+        data(3) = Settings.PACKET_TYPE.Config 'Command code
 
         If IsNumeric(maxh) And IsNumeric(maxm) Then
             Dim h() As Byte = BitConverter.GetBytes(CInt(maxh))
@@ -98,7 +98,7 @@ Module Serial
         data(2) = CType(templen And &HFF, Byte)
         templen >>= 8
         data(1) = CType(templen And &HFF, Byte)
-        data(3) = &H10 'Command code
+        data(3) = Settings.PACKET_TYPE.Monitor 'Command code
         data(4) = Calc_CRC(data)
         Send_String(data)
     End Sub
@@ -134,7 +134,7 @@ Module Serial
         data(2) = CType(templen And &HFF, Byte)
         templen >>= 8
         data(1) = CType(templen And &HFF, Byte)
-        data(3) = &H0 'Command code
+        data(3) = Settings.PACKET_TYPE.CheckAlive 'Command code
         data(4) = Calc_CRC(data)
         Send_String(data)
         FrmMain.Logging("Check Alive", 0)
@@ -152,7 +152,7 @@ Module Serial
         data(2) = CType(templen And &HFF, Byte)
         templen >>= 8
         data(1) = CType(templen And &HFF, Byte)
-        data(3) = &H21 'Command code
+        data(3) = Settings.PACKET_TYPE.GetConfig 'Command code
         data(4) = Calc_CRC(data)
         Send_String(data)
         FrmMain.Logging("GetConfig", 0)
@@ -187,7 +187,7 @@ Module Serial
         itm(9) = CStr(Ser_Bytes_In(29))
         itm(10) = "" ' milliseconds
         itm(11) = "ALARM"
-        itm(12) = ReturnAlarm(CType(Ser_Bytes_In(30) And &H3F, Byte))
+        itm(12) = ReturnAlarm(CType(Ser_Bytes_In(30) And Settings.ALARM.AT_MSK_TYPE, Byte))
 
         lvtap = New ListViewItem(itm)
         lvtap.ForeColor = Color.Red
@@ -292,14 +292,14 @@ Module Serial
         data(2) = CType(templen And &HFF, Byte)
         templen >>= 8
         data(1) = CType(templen And &HFF, Byte)
-        data(3) = &H2 'Command code 
+        data(3) = Settings.PACKET_TYPE.Start_Tap 'Command code 
         data(4) = 0 'Status (unused)
         'Tap status
         data(5) = 0
         data(6) = 0
         data(7) = 0
         data(8) = 0
-        data(9) = 2 'Tap stopped
+        data(9) = Settings.TAP_TYPE.STOP_ 'Tap stopped
         data(10) = 0 'Flow handle
         data(11) = Calc_CRC(data)
         Send_String(data)
@@ -319,7 +319,7 @@ Module Serial
         data(2) = CType(templen And &HFF, Byte)
         templen >>= 8
         data(1) = CType(templen And &HFF, Byte)
-        data(3) = &H2 'Command code
+        data(3) = Settings.PACKET_TYPE.Start_Tap 'Command code
 
         Dim calval As Integer = GetCalVal(dose)
         If on_off = 1 Then
@@ -349,7 +349,7 @@ Module Serial
         data(2) = CType(templen And &HFF, Byte)
         templen >>= 8
         data(1) = CType(templen And &HFF, Byte)
-        data(3) = &HE3 'Command code
+        data(3) = Settings.PACKET_TYPE.Reset_Error 'Command code
         data(4) = Calc_CRC(data)
         Send_String(data)
         FrmMain.Logging("RESET ERROR", 0)
@@ -367,7 +367,7 @@ Module Serial
         data(2) = CType(templen And &HFF, Byte)
         templen >>= 8
         data(1) = CType(templen And &HFF, Byte)
-        data(3) = &H30 'Command code
+        data(3) = Settings.PACKET_TYPE.SetServoToServicePos 'Command code
         data(4) = Calc_CRC(data)
         Send_String(data)
         FrmMain.Logging("Set servo in service position", 0)
