@@ -337,7 +337,7 @@ Public Class FrmMain
             lines.Add(String.Join(sep, cols.Select(Function(c) itm.SubItems(c.Index).Text)))
         Next
         IO.File.WriteAllLines("Tap.csv", lines)
-        Logging("Tap list written to " & IO.Path.GetFullPath("Tap.csv"), 4)
+        Logging("Tap list written to " & IO.Path.GetFullPath("Tap.csv"), LOGTYPE.Internal)
 
     End Sub
 
@@ -353,11 +353,11 @@ Public Class FrmMain
 
         ' Reply layout as read here: bytes 4 to 6 are the open, close and service servo positions,
         ' 7 and 8 the hold current, 9 and 10 the move current, 11 and 12 the operating mode.
-        Logging("OpenVal: " & CStr(Serial.Ser_Bytes_In(4)), 1)
-        Logging("CloseVal: " & CStr(Serial.Ser_Bytes_In(5)), 1)
-        Logging("ServiceVal: " & CStr(Serial.Ser_Bytes_In(6)), 1)
+        Logging("OpenVal: " & CStr(Serial.Ser_Bytes_In(4)), LOGTYPE.Receive)
+        Logging("CloseVal: " & CStr(Serial.Ser_Bytes_In(5)), LOGTYPE.Receive)
+        Logging("ServiceVal: " & CStr(Serial.Ser_Bytes_In(6)), LOGTYPE.Receive)
 
-        Logging("Operating Mode: " & CStr(Omzet.CAL_Int(Serial.Ser_Bytes_In(11), Serial.Ser_Bytes_In(12))), 1)
+        Logging("Operating Mode: " & CStr(Omzet.CAL_Int(Serial.Ser_Bytes_In(11), Serial.Ser_Bytes_In(12))), LOGTYPE.Receive)
 
         ' The current limits from the node overwrite the text boxes without saving them. They are
         ' saved only when a box is left or Config is pressed.
@@ -372,20 +372,11 @@ Public Class FrmMain
     End Sub
 
 
-    'Message code
-    ' 2 send
-    ' 1 receive
-    ' 3 error
-    ' 4 tap
-    ' 5 tap battery low
-    ' 6 tap low flow
-    '7 send hex
-
     Public Sub Logging(ByVal tekst As String, ByVal SendReceive As Int16)
 
-        ' Codes 2, 5, 6 and 7 get no timestamp; every other code is prefixed with the time of day
-        ' and a tab.
-        If SendReceive = 2 Or SendReceive = 5 Or SendReceive = 6 Or SendReceive = 7 Then
+        ' These four codes get no timestamp; every other code is prefixed with the time of day and a
+        ' tab.
+        If SendReceive = LOGTYPE.Debug Or SendReceive = LOGTYPE.Logging Or SendReceive = LOGTYPE.LoggingData Or SendReceive = LOGTYPE.SendNOTIME Then
             lst_Log_str.Add(tekst)
         Else
             lst_Log_str.Add(Now.TimeOfDay.ToString + vbTab + tekst)
@@ -414,34 +405,34 @@ Public Class FrmMain
 
             Select Case lst_Log_bl(tel)
 
-                Case 0 'send
+                Case LOGTYPE.Send
                     Settings.dblMsgSend = Settings.dblMsgSend + 1
                     ToolStripStatusLabel_MsgSend.Text = "Send: " + CStr(Settings.dblMsgSend)
                     RichTextBox_Log.SelectionColor = Color.Blue
 
-                Case 7 'send
+                Case LOGTYPE.SendNOTIME
                     Settings.dblMsgSend = Settings.dblMsgSend + 1
                     ToolStripStatusLabel_MsgSend.Text = "Send: " + CStr(Settings.dblMsgSend)
                     RichTextBox_Log.SelectionColor = Color.Blue
 
 
-                Case 1 'receive
+                Case LOGTYPE.Receive
                     Settings.dblMsgRec = Settings.dblMsgRec + 1
                     ToolStripStatusLabel_MsgRec.Text = "Received: " + CStr(Settings.dblMsgRec)
                     RichTextBox_Log.SelectionColor = Color.Green
 
-                Case 3 'error
+                Case LOGTYPE.Error_
                     Settings.dblMsgError = Settings.dblMsgError + 1
                     ToolStripStatusLabel_MsgError.Text = "Error: " + CStr(Settings.dblMsgError)
                     RichTextBox_Log.SelectionColor = Color.Red
 
-                Case 4 'tap
+                Case LOGTYPE.Internal
                     RichTextBox_Log.SelectionColor = Color.Violet
 
-                Case 5 'tap 
+                Case LOGTYPE.Logging
                     RichTextBox_Log.SelectionColor = Color.Orange
 
-                Case 6 'tap 
+                Case LOGTYPE.LoggingData
                     RichTextBox_Log.SelectionColor = Color.DarkOrange
 
                 Case Else
@@ -450,9 +441,9 @@ Public Class FrmMain
             End Select
 
             RichTextBox_Log.AppendText(lst_Log_str(tel))
-            ' Codes 2, 6 and 7 get no line break, so the next queued entry continues on the same
-            ' line. Code 2 has no Case of its own: it is drawn gray and not counted as sent.
-            If Not lst_Log_bl(tel) = 2 And Not lst_Log_bl(tel) = 6 And Not lst_Log_bl(tel) = 7 Then RichTextBox_Log.AppendText(vbCrLf)
+            ' These three codes get no line break, so the next queued entry continues on the same
+            ' line. Debug has no Case of its own: it is drawn gray and not counted as sent.
+            If Not lst_Log_bl(tel) = LOGTYPE.Debug And Not lst_Log_bl(tel) = LOGTYPE.LoggingData And Not lst_Log_bl(tel) = LOGTYPE.SendNOTIME Then RichTextBox_Log.AppendText(vbCrLf)
             RichTextBox_Log.ScrollToCaret()
 
 

@@ -34,7 +34,7 @@ Module Serial
         End If
         data(8) = Calc_CRC(data)
         Send_String(data)
-        FrmMain.Logging("Config", 0)
+        FrmMain.Logging("Config", LOGTYPE.Send)
     End Sub
 
     ' SUB       DoConfig2
@@ -66,7 +66,7 @@ Module Serial
 
         data(10) = Calc_CRC(data)
         Send_String(data)
-        FrmMain.Logging("Config", 0)
+        FrmMain.Logging("Config", LOGTYPE.Send)
     End Sub
 
     ' SUB       Do_PrintTap
@@ -119,7 +119,7 @@ Module Serial
         data(4) = CType(pos, Byte)
         data(5) = Calc_CRC(data)
         Send_String(data)
-        FrmMain.Logging("Set Servo Pos: " & pos, 0)
+        FrmMain.Logging("Set Servo Pos: " & pos, LOGTYPE.Send)
     End Sub
 
     ' SUB       Send_CheckAlive
@@ -137,7 +137,7 @@ Module Serial
         data(3) = Settings.PACKET_TYPE.CheckAlive 'Command code
         data(4) = Calc_CRC(data)
         Send_String(data)
-        FrmMain.Logging("Check Alive", 0)
+        FrmMain.Logging("Check Alive", LOGTYPE.Send)
     End Sub
 
     ' SUB       Send_GetConfig
@@ -155,7 +155,7 @@ Module Serial
         data(3) = Settings.PACKET_TYPE.GetConfig 'Command code
         data(4) = Calc_CRC(data)
         Send_String(data)
-        FrmMain.Logging("GetConfig", 0)
+        FrmMain.Logging("GetConfig", LOGTYPE.Send)
     End Sub
 
     ' SUB       Do_Alarm
@@ -303,7 +303,7 @@ Module Serial
         data(10) = 0 'Flow handle
         data(11) = Calc_CRC(data)
         Send_String(data)
-        FrmMain.Logging("Stop Tap", 0)
+        FrmMain.Logging("Stop Tap", LOGTYPE.Send)
     End Sub
 
     ' SUB       DoStartTap
@@ -333,7 +333,7 @@ Module Serial
             data(10) = GetTapSett(dose) 'flow handle
             data(11) = Calc_CRC(data)
             Send_String(data)
-            FrmMain.Logging("Start Tap: " & dose & " - " & calval, 0)
+            FrmMain.Logging("Start Tap: " & dose & " - " & calval, LOGTYPE.Send)
         End If
     End Sub
 
@@ -352,7 +352,7 @@ Module Serial
         data(3) = Settings.PACKET_TYPE.Reset_Error 'Command code
         data(4) = Calc_CRC(data)
         Send_String(data)
-        FrmMain.Logging("RESET ERROR", 0)
+        FrmMain.Logging("RESET ERROR", LOGTYPE.Send)
     End Sub
 
     ' SUB       DoSetToServicePos
@@ -370,7 +370,7 @@ Module Serial
         data(3) = Settings.PACKET_TYPE.SetServoToServicePos 'Command code
         data(4) = Calc_CRC(data)
         Send_String(data)
-        FrmMain.Logging("Set servo in service position", 0)
+        FrmMain.Logging("Set servo in service position", LOGTYPE.Send)
     End Sub
     ' SUB       DoSerial
     '
@@ -380,53 +380,53 @@ Module Serial
         Dim x As Long
         Dim tmp As String = ""
         If FrmMain.ChkShowRaw.Checked Then
-            FrmMain.Logging(BitConverter.ToString(Ser_Bytes_In, 0, CInt(SerialFrameLen + 4)), 1)
+            FrmMain.Logging(BitConverter.ToString(Ser_Bytes_In, 0, CInt(SerialFrameLen + 4)), LOGTYPE.Receive)
         End If
         Select Case Ser_Bytes_In(3)
             Case CType(Settings.PACKET_TYPE.CheckAlive, Byte)
-                FrmMain.Logging("Alive: v" & Format(Fix(Ser_Bytes_In(4) / 10), "0") & "." & Format(CType(Ser_Bytes_In(4) Mod 10, Short), "0"), 1)
+                FrmMain.Logging("Alive: v" & Format(Fix(Ser_Bytes_In(4) / 10), "0") & "." & Format(CType(Ser_Bytes_In(4) Mod 10, Short), "0"), LOGTYPE.Receive)
                 FrmMain.SetVersion(Ser_Bytes_In(4))
                 FrmMain.Activate_Controls(True)
             Case CType(Settings.PACKET_TYPE.Dose_Changed, Byte)
-                FrmMain.Logging("Dose changed: " & Ser_Bytes_In(4) & " - " & Ser_Bytes_In(5), 1)
+                FrmMain.Logging("Dose changed: " & Ser_Bytes_In(4) & " - " & Ser_Bytes_In(5), LOGTYPE.Receive)
                 If Not FrmMain.ChkNoTapResp.Checked Then
                     DoStartTap(Ser_Bytes_In(4), Ser_Bytes_In(5))
                 End If
             Case CType(Settings.PACKET_TYPE.Tap_Done, Byte)
-                FrmMain.Logging("Tap Done", 1)
+                FrmMain.Logging("Tap Done", LOGTYPE.Receive)
                 Do_PrintTap()
             Case CType(Settings.PACKET_TYPE.Tap_Info, Byte)
                 Dim info As String = "Tap Info: "
                 info &= CType(Ser_Bytes_In(4), String) & " - " & Long_Int(Ser_Bytes_In(8), Ser_Bytes_In(7), Ser_Bytes_In(6), Ser_Bytes_In(5)).ToString
-                FrmMain.Logging(info, 1)
+                FrmMain.Logging(info, LOGTYPE.Receive)
             Case CType(Settings.PACKET_TYPE.FoamState, Byte)
-                FrmMain.Logging("FOAM STATE: " & ReturnFoamState(Ser_Bytes_In(4)), 1)
+                FrmMain.Logging("FOAM STATE: " & ReturnFoamState(Ser_Bytes_In(4)), LOGTYPE.Receive)
             Case CType(Settings.PACKET_TYPE.Monitor, Byte)
                 If Frm_Mon.Visible Then
                     Frm_Mon.UpdateMon(CType(Ser_Cnt, Short))
                 End If
             Case CType(Settings.PACKET_TYPE.Config, Byte)
-                FrmMain.Logging("Config received", 1)
+                FrmMain.Logging("Config received", LOGTYPE.Receive)
                 FrmMain.Handle_Config()
             Case CType(Settings.PACKET_TYPE.ACK, Byte)
-                FrmMain.Logging("ACK", 1)
+                FrmMain.Logging("ACK", LOGTYPE.Receive)
                 Settings.dblACKcnt += 1
                 FrmMain.ToolStripStatusLabel_Ack.Text = "ACK: " & Settings.dblACKcnt
             Case CType(Settings.PACKET_TYPE.NACK, Byte)
-                FrmMain.Logging("NACK", 1)
+                FrmMain.Logging("NACK", LOGTYPE.Receive)
                 Settings.dblNACKcnt += 1
                 FrmMain.ToolStripStatusLabel_Nack.Text = "NACK: " & Settings.dblNACKcnt
             Case CType(Settings.PACKET_TYPE.Error_, Byte)
-                FrmMain.Logging("ERROR: " & Return_Error(CType(Ser_Bytes_In(4), Settings.ERROR_TYPE)), 3)
+                FrmMain.Logging("ERROR: " & Return_Error(CType(Ser_Bytes_In(4), Settings.ERROR_TYPE)), LOGTYPE.Error_)
             Case CType(Settings.PACKET_TYPE.DebugInfo, Byte)
                 If FrmMain.ChkLogDebug.Checked Then
                     For x = 4 To SerialFrameLen + 2
                         tmp &= Chr(Ser_Bytes_In(CInt(x)))
                     Next
-                    FrmMain.Logging(tmp, 2)
+                    FrmMain.Logging(tmp, LOGTYPE.Debug)
                 End If
             Case Else
-                FrmMain.Logging("UNKNOWN MESSAGE: " & BitConverter.ToString(Ser_Bytes_In, 0, CInt(SerialFrameLen + 4)), 1)
+                FrmMain.Logging("UNKNOWN MESSAGE: " & BitConverter.ToString(Ser_Bytes_In, 0, CInt(SerialFrameLen + 4)), LOGTYPE.Receive)
         End Select
     End Sub
 
@@ -441,7 +441,7 @@ Module Serial
             Case Else
                 SerTimeOut += 1
                 If SerTimeOut > SERIAL_TIMEOUT Then
-                    FrmMain.Logging("Serial Timeout", 1)
+                    FrmMain.Logging("Serial Timeout", LOGTYPE.Receive)
                     Ser_Cnt = 0
                     SerialRecState = CType(Settings.REC_STATE.WaitForStart, Byte)
                     SerTimeOut = 0
@@ -472,7 +472,7 @@ Module Serial
                                 DoSerial()
                             End If
                         Else
-                            FrmMain.Logging("CRC ERROR: Command: 0x" & Hex(Ser_Bytes_In(3)) & " - Received 0x" & Hex(Ser_Bytes_In(Ser_Cnt)) & " - Calculated 0x" & Hex(Calc_CRC(Ser_Bytes_In)), 1)
+                            FrmMain.Logging("CRC ERROR: Command: 0x" & Hex(Ser_Bytes_In(3)) & " - Received 0x" & Hex(Ser_Bytes_In(Ser_Cnt)) & " - Calculated 0x" & Hex(Calc_CRC(Ser_Bytes_In)), LOGTYPE.Receive)
                         End If
                         Ser_Cnt = 0
                         SerialRecState = CType(Settings.REC_STATE.WaitForStart, Byte)
@@ -502,13 +502,13 @@ Module Serial
     Public Sub Send_String(ByVal data() As Byte)
         Dim l As Integer = ((CInt(data(1)) << 8) + CInt(data(2))) + 4
         If FrmMain.ChkShowRaw.Checked Then
-            FrmMain.Logging(BitConverter.ToString(data, 0, l), 0)
+            FrmMain.Logging(BitConverter.ToString(data, 0, l), LOGTYPE.Send)
         End If
         If (FrmMain.SerialPortLON.IsOpen And ONLINE) Then
             Try
                 FrmMain.SerialPortLON.Write(data, 0, l)
             Catch
-                FrmMain.Logging("Error sending", 4)
+                FrmMain.Logging("Error sending", LOGTYPE.Internal)
             End Try
         End If
     End Sub
