@@ -45,7 +45,7 @@ Public Class FrmMain
 
 
         ' Only the exact lower-case string "true" turns debug logging on.
-        If XML.SearchXML("SETTINGS\Settings.xml", "Set_ID", "PROG", "DebugLog") = "true" Then
+        If XML.SearchXML(Settings.XML_SettingsFile, "Set_ID", "PROG", "DebugLog") = "true" Then
             ChkLogDebug.Checked = True
         Else
             ChkLogDebug.Checked = False
@@ -71,29 +71,29 @@ Public Class FrmMain
         ' The items must be added before the index is set. Setting it fires
         ' Cmb1_SelectedIndexChanged, which writes the same value back to the XML. A stored value
         ' outside 0 to 3 makes the assignment throw.
-        Cmb1.SelectedIndex = XML.SearchXML("SETTINGS\Settings.xml", "Set_ID", "NODE", "TT1")
+        Cmb1.SelectedIndex = XML.SearchXML(Settings.XML_SettingsFile, "Set_ID", "NODE", "TT1")
 
 
         Cmb2.Items.AddRange(TapTypes)
-        Cmb2.SelectedIndex = XML.SearchXML("SETTINGS\Settings.xml", "Set_ID", "NODE", "TT2")
+        Cmb2.SelectedIndex = XML.SearchXML(Settings.XML_SettingsFile, "Set_ID", "NODE", "TT2")
 
         Cmb3.Items.AddRange(TapTypes)
-        Cmb3.SelectedIndex = XML.SearchXML("SETTINGS\Settings.xml", "Set_ID", "NODE", "TT3")
+        Cmb3.SelectedIndex = XML.SearchXML(Settings.XML_SettingsFile, "Set_ID", "NODE", "TT3")
 
         Cmb4.Items.AddRange(TapTypes)
-        Cmb4.SelectedIndex = XML.SearchXML("SETTINGS\Settings.xml", "Set_ID", "NODE", "TT4")
+        Cmb4.SelectedIndex = XML.SearchXML(Settings.XML_SettingsFile, "Set_ID", "NODE", "TT4")
 
-        TxtCal1.Text = XML.SearchXML("SETTINGS\Settings.xml", "Set_ID", "NODE", "CAL1")
-        TxtCal2.Text = XML.SearchXML("SETTINGS\Settings.xml", "Set_ID", "NODE", "CAL2")
-        TxtCal3.Text = XML.SearchXML("SETTINGS\Settings.xml", "Set_ID", "NODE", "CAL3")
-        TxtCal4.Text = XML.SearchXML("SETTINGS\Settings.xml", "Set_ID", "NODE", "CAL4")
+        TxtCal1.Text = XML.SearchXML(Settings.XML_SettingsFile, "Set_ID", "NODE", "CAL1")
+        TxtCal2.Text = XML.SearchXML(Settings.XML_SettingsFile, "Set_ID", "NODE", "CAL2")
+        TxtCal3.Text = XML.SearchXML(Settings.XML_SettingsFile, "Set_ID", "NODE", "CAL3")
+        TxtCal4.Text = XML.SearchXML(Settings.XML_SettingsFile, "Set_ID", "NODE", "CAL4")
 
         ' Only a stored 1 checks the box; any other value leaves the designer default. Checking it
         ' fires CheckedChanged, which writes 1 back.
-        If XML.SearchXML("SETTINGS\Settings.xml", "Set_ID", "NODE", "FLOW1") = 1 Then ChkFlowD1.Checked = True
-        If XML.SearchXML("SETTINGS\Settings.xml", "Set_ID", "NODE", "FLOW2") = 1 Then ChkFlowD2.Checked = True
-        If XML.SearchXML("SETTINGS\Settings.xml", "Set_ID", "NODE", "FLOW3") = 1 Then ChkFlowD3.Checked = True
-        If XML.SearchXML("SETTINGS\Settings.xml", "Set_ID", "NODE", "FLOW4") = 1 Then ChkFlowD4.Checked = True
+        If XML.SearchXML(Settings.XML_SettingsFile, "Set_ID", "NODE", "FLOW1") = 1 Then ChkFlowD1.Checked = True
+        If XML.SearchXML(Settings.XML_SettingsFile, "Set_ID", "NODE", "FLOW2") = 1 Then ChkFlowD2.Checked = True
+        If XML.SearchXML(Settings.XML_SettingsFile, "Set_ID", "NODE", "FLOW3") = 1 Then ChkFlowD3.Checked = True
+        If XML.SearchXML(Settings.XML_SettingsFile, "Set_ID", "NODE", "FLOW4") = 1 Then ChkFlowD4.Checked = True
 
         TxtMaxHoldCurr.Text = CStr(My.Settings.Max_Hold)
         TxtMaxMoveCurr.Text = CStr(My.Settings.Max_Move)
@@ -486,51 +486,51 @@ Public Class FrmMain
     End Sub
 
     Private Sub Cmb1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cmb1.SelectedIndexChanged
-        XML.UpdateXML("SETTINGS\Settings.xml", "Set_ID", "NODE", "TT1", CStr(Cmb1.SelectedIndex))
+        XML.UpdateXML(Settings.XML_SettingsFile, "Set_ID", "NODE", "TT1", CStr(Cmb1.SelectedIndex))
     End Sub
 
     Private Sub Cmb2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cmb2.SelectedIndexChanged
-        XML.UpdateXML("SETTINGS\Settings.xml", "Set_ID", "NODE", "TT2", CStr(Cmb2.SelectedIndex))
+        XML.UpdateXML(Settings.XML_SettingsFile, "Set_ID", "NODE", "TT2", CStr(Cmb2.SelectedIndex))
     End Sub
 
     Private Sub Cmb3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cmb3.SelectedIndexChanged
-        XML.UpdateXML("SETTINGS\Settings.xml", "Set_ID", "NODE", "TT3", CStr(Cmb3.SelectedIndex))
+        XML.UpdateXML(Settings.XML_SettingsFile, "Set_ID", "NODE", "TT3", CStr(Cmb3.SelectedIndex))
     End Sub
 
     Private Sub Cmb4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cmb4.SelectedIndexChanged
-        XML.UpdateXML("SETTINGS\Settings.xml", "Set_ID", "NODE", "TT4", CStr(Cmb4.SelectedIndex))
+        XML.UpdateXML(Settings.XML_SettingsFile, "Set_ID", "NODE", "TT4", CStr(Cmb4.SelectedIndex))
     End Sub
 
     Private Sub ChkFlowD1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ChkFlowD1.CheckedChanged
         If ChkFlowD1.Checked Then
-            XML.UpdateXML("SETTINGS\Settings.xml", "Set_ID", "NODE", "FLOW1", CStr(1))
+            XML.UpdateXML(Settings.XML_SettingsFile, "Set_ID", "NODE", "FLOW1", CStr(1))
         Else
-            XML.UpdateXML("SETTINGS\Settings.xml", "Set_ID", "NODE", "FLOW1", CStr(0))
+            XML.UpdateXML(Settings.XML_SettingsFile, "Set_ID", "NODE", "FLOW1", CStr(0))
         End If
     End Sub
 
 
     Private Sub ChkFlowD2_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ChkFlowD2.CheckedChanged
         If ChkFlowD2.Checked Then
-            XML.UpdateXML("SETTINGS\Settings.xml", "Set_ID", "NODE", "FLOW2", CStr(1))
+            XML.UpdateXML(Settings.XML_SettingsFile, "Set_ID", "NODE", "FLOW2", CStr(1))
         Else
-            XML.UpdateXML("SETTINGS\Settings.xml", "Set_ID", "NODE", "FLOW2", CStr(0))
+            XML.UpdateXML(Settings.XML_SettingsFile, "Set_ID", "NODE", "FLOW2", CStr(0))
         End If
     End Sub
 
     Private Sub ChkFlowD3_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ChkFlowD3.CheckedChanged
         If ChkFlowD3.Checked Then
-            XML.UpdateXML("SETTINGS\Settings.xml", "Set_ID", "NODE", "FLOW3", CStr(1))
+            XML.UpdateXML(Settings.XML_SettingsFile, "Set_ID", "NODE", "FLOW3", CStr(1))
         Else
-            XML.UpdateXML("SETTINGS\Settings.xml", "Set_ID", "NODE", "FLOW3", CStr(0))
+            XML.UpdateXML(Settings.XML_SettingsFile, "Set_ID", "NODE", "FLOW3", CStr(0))
         End If
     End Sub
 
     Private Sub ChkFlowD4_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ChkFlowD4.CheckedChanged
         If ChkFlowD4.Checked Then
-            XML.UpdateXML("SETTINGS\Settings.xml", "Set_ID", "NODE", "FLOW4", CStr(1))
+            XML.UpdateXML(Settings.XML_SettingsFile, "Set_ID", "NODE", "FLOW4", CStr(1))
         Else
-            XML.UpdateXML("SETTINGS\Settings.xml", "Set_ID", "NODE", "FLOW4", CStr(0))
+            XML.UpdateXML(Settings.XML_SettingsFile, "Set_ID", "NODE", "FLOW4", CStr(0))
         End If
     End Sub
 
@@ -564,7 +564,7 @@ Public Class FrmMain
     Private Sub TxtCal1_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtCal1.Leave
         ' Empty text fails IsNumeric too, so the box can't be left until it holds a number.
         If IsNumeric(TxtCal1.Text) Then
-            XML.UpdateXML("SETTINGS\Settings.xml", "Set_ID", "NODE", "CAL1", TxtCal1.Text)
+            XML.UpdateXML(Settings.XML_SettingsFile, "Set_ID", "NODE", "CAL1", TxtCal1.Text)
         Else
             MsgBox("Not a valid number", MsgBoxStyle.Exclamation, "Error")
             TxtCal1.Focus()
@@ -575,7 +575,7 @@ Public Class FrmMain
     Private Sub TxtCal2_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtCal2.Leave
 
         If IsNumeric(TxtCal2.Text) Then
-            XML.UpdateXML("SETTINGS\Settings.xml", "Set_ID", "NODE", "CAL2", TxtCal2.Text)
+            XML.UpdateXML(Settings.XML_SettingsFile, "Set_ID", "NODE", "CAL2", TxtCal2.Text)
         Else
             MsgBox("Not a valid number", MsgBoxStyle.Exclamation, "Error")
             TxtCal2.Focus()
@@ -585,7 +585,7 @@ Public Class FrmMain
     Private Sub TxtCal3_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtCal3.Leave
 
         If IsNumeric(TxtCal3.Text) Then
-            XML.UpdateXML("SETTINGS\Settings.xml", "Set_ID", "NODE", "CAL3", TxtCal3.Text)
+            XML.UpdateXML(Settings.XML_SettingsFile, "Set_ID", "NODE", "CAL3", TxtCal3.Text)
         Else
             MsgBox("Not a valid number", MsgBoxStyle.Exclamation, "Error")
             TxtCal3.Focus()
@@ -594,7 +594,7 @@ Public Class FrmMain
     Private Sub TxtCal4_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtCal4.Leave
 
         If IsNumeric(TxtCal4.Text) Then
-            XML.UpdateXML("SETTINGS\Settings.xml", "Set_ID", "NODE", "CAL4", TxtCal4.Text)
+            XML.UpdateXML(Settings.XML_SettingsFile, "Set_ID", "NODE", "CAL4", TxtCal4.Text)
         Else
             MsgBox("Not a valid number", MsgBoxStyle.Exclamation, "Error")
             TxtCal4.Focus()
@@ -627,7 +627,7 @@ Public Class FrmMain
     Private Sub TxtMaxHoldCurr_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtMaxHoldCurr.Leave
 
         If IsNumeric(TxtMaxHoldCurr.Text) Then
-            XML.UpdateXML("SETTINGS\Settings.xml", "Set_ID", "NODE", "MAXHC", TxtMaxHoldCurr.Text)
+            XML.UpdateXML(Settings.XML_SettingsFile, "Set_ID", "NODE", "MAXHC", TxtMaxHoldCurr.Text)
 
         Else
             MsgBox("Not a valid number", MsgBoxStyle.Exclamation, "Error")
@@ -648,7 +648,7 @@ Public Class FrmMain
     Private Sub TxtMaxMoveCurr_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtMaxMoveCurr.Leave
 
         If IsNumeric(TxtMaxMoveCurr.Text) Then
-            XML.UpdateXML("SETTINGS\Settings.xml", "Set_ID", "NODE", "MAXMC", TxtMaxMoveCurr.Text)
+            XML.UpdateXML(Settings.XML_SettingsFile, "Set_ID", "NODE", "MAXMC", TxtMaxMoveCurr.Text)
 
         Else
             MsgBox("Not a valid number", MsgBoxStyle.Exclamation, "Error")
