@@ -22,7 +22,7 @@ Public Class CRC32
             j = 8
             Do
                 If (temp And 1) = 1 Then
-                    temp = CType(temp >> 1, UInteger) Xor poly
+                    temp = (temp >> 1) Xor poly
                 Else
                     temp >>= 1
                 End If
@@ -37,9 +37,9 @@ Public Class CRC32
         Dim crc As UInteger = &HFFFFFFFFUI
         For i As Integer = 0 To bytes.Length - 1
             Dim index As Byte = CByte((crc And &HFFUI) Xor bytes(i))
-            crc = CType((crc >> 8) Xor table(index), UInteger)
+            crc = (crc >> 8) Xor table(index)
         Next
-        Return CType(Not crc, UInteger)
+        Return Not crc
     End Function
 
     ''' <summary>
@@ -49,9 +49,9 @@ Public Class CRC32
         Dim crc As UInteger = &HFFFFFFFFUI
         For i As Integer = 0 To len - 1
             Dim index As Byte = CByte((crc And &HFFUI) Xor bytes(i))
-            crc = CType((crc >> 8) Xor table(index), UInteger)
+            crc = (crc >> 8) Xor table(index)
         Next
-        Return CType(Not crc, UInteger)
+        Return Not crc
     End Function
 
 End Class

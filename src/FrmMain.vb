@@ -179,7 +179,7 @@ Public Class FrmMain
                 Serial.SerialRecState = Settings.REC_STATE.WaitForStart
 
                 BtnStart.Image = My.Resources.Pause_Normal_Red_icon_16_16
-                ToolStripStatusLabel_Serial.Text = "Port " + CStr(SerialPortLON.PortName) + " open"
+                ToolStripStatusLabel_Serial.Text = "Port " + SerialPortLON.PortName + " open"
                 CboSerialPorts.Enabled = False
                 ' A check-alive is sent at once so the node answers as soon as the port opens. The
                 ' controls are not enabled on this path.
@@ -503,34 +503,34 @@ Public Class FrmMain
 
     Private Sub ChkFlowD1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ChkFlowD1.CheckedChanged
         If ChkFlowD1.Checked Then
-            XML.UpdateXML(Settings.XML_SettingsFile, "Set_ID", "NODE", "FLOW1", CStr(1))
+            XML.UpdateXML(Settings.XML_SettingsFile, "Set_ID", "NODE", "FLOW1", "1")
         Else
-            XML.UpdateXML(Settings.XML_SettingsFile, "Set_ID", "NODE", "FLOW1", CStr(0))
+            XML.UpdateXML(Settings.XML_SettingsFile, "Set_ID", "NODE", "FLOW1", "0")
         End If
     End Sub
 
 
     Private Sub ChkFlowD2_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ChkFlowD2.CheckedChanged
         If ChkFlowD2.Checked Then
-            XML.UpdateXML(Settings.XML_SettingsFile, "Set_ID", "NODE", "FLOW2", CStr(1))
+            XML.UpdateXML(Settings.XML_SettingsFile, "Set_ID", "NODE", "FLOW2", "1")
         Else
-            XML.UpdateXML(Settings.XML_SettingsFile, "Set_ID", "NODE", "FLOW2", CStr(0))
+            XML.UpdateXML(Settings.XML_SettingsFile, "Set_ID", "NODE", "FLOW2", "0")
         End If
     End Sub
 
     Private Sub ChkFlowD3_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ChkFlowD3.CheckedChanged
         If ChkFlowD3.Checked Then
-            XML.UpdateXML(Settings.XML_SettingsFile, "Set_ID", "NODE", "FLOW3", CStr(1))
+            XML.UpdateXML(Settings.XML_SettingsFile, "Set_ID", "NODE", "FLOW3", "1")
         Else
-            XML.UpdateXML(Settings.XML_SettingsFile, "Set_ID", "NODE", "FLOW3", CStr(0))
+            XML.UpdateXML(Settings.XML_SettingsFile, "Set_ID", "NODE", "FLOW3", "0")
         End If
     End Sub
 
     Private Sub ChkFlowD4_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ChkFlowD4.CheckedChanged
         If ChkFlowD4.Checked Then
-            XML.UpdateXML(Settings.XML_SettingsFile, "Set_ID", "NODE", "FLOW4", CStr(1))
+            XML.UpdateXML(Settings.XML_SettingsFile, "Set_ID", "NODE", "FLOW4", "1")
         Else
-            XML.UpdateXML(Settings.XML_SettingsFile, "Set_ID", "NODE", "FLOW4", CStr(0))
+            XML.UpdateXML(Settings.XML_SettingsFile, "Set_ID", "NODE", "FLOW4", "0")
         End If
     End Sub
 

@@ -24,8 +24,7 @@ Module Omzet
             hex_ = CByte(hex_ + (Asc(temp) - 55))
         End If
 
-        AsciiHex = hex_
-        Return AsciiHex
+        Return hex_
     End Function
 
 

@@ -115,8 +115,8 @@ Module Serial
         data(2) = CType(templen And &HFF, Byte)
         templen >>= 8
         data(1) = CType(templen And &HFF, Byte)
-        data(3) = CType(pt, Byte)
-        data(4) = CType(pos, Byte)
+        data(3) = pt
+        data(4) = pos
         data(5) = Calc_CRC(data)
         Send_String(data)
         FrmMain.Logging("Set Servo Pos: " & pos, LOGTYPE.Send)
@@ -232,7 +232,7 @@ Module Serial
             Case 3
                 Return CType(FrmMain.Cmb4.SelectedIndex, Byte)
             Case Else
-                Return CType(0, Byte)
+                Return 0
         End Select
     End Function
 
@@ -251,7 +251,7 @@ Module Serial
             Case 3
                 Return CInt(Val(FrmMain.TxtCal4.Text))
             Case Else
-                Return CType(0, Integer)
+                Return 0
         End Select
     End Function
 
@@ -274,9 +274,9 @@ Module Serial
                 sett = False
         End Select
         If sett Then
-            Return CType(1, Byte)
+            Return 1
         End If
-        Return CType(0, Byte)
+        Return 0
     End Function
 
     ' SUB       DoStopTap
